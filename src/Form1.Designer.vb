@@ -27,8 +27,8 @@ Partial Class Form1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.BackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ForwardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.XtraToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FaceBookToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TwitterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.YouTubeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SocialMediaNewsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
@@ -47,7 +47,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackToolStripMenuItem, Me.ForwardToolStripMenuItem, Me.HomeToolStripMenuItem, Me.XtraToolStripMenuItem, Me.YouTubeToolStripMenuItem, Me.SocialMediaNewsToolStripMenuItem, Me.ToolStripMenuItem3})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackToolStripMenuItem, Me.ForwardToolStripMenuItem, Me.FaceBookToolStripMenuItem, Me.TwitterToolStripMenuItem, Me.YouTubeToolStripMenuItem, Me.SocialMediaNewsToolStripMenuItem, Me.ToolStripMenuItem3})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(784, 24)
@@ -66,17 +66,17 @@ Partial Class Form1
         Me.ForwardToolStripMenuItem.Size = New System.Drawing.Size(27, 20)
         Me.ForwardToolStripMenuItem.Text = ">"
         '
-        'HomeToolStripMenuItem
+        'FaceBookToolStripMenuItem
         '
-        Me.HomeToolStripMenuItem.Name = "HomeToolStripMenuItem"
-        Me.HomeToolStripMenuItem.Size = New System.Drawing.Size(70, 20)
-        Me.HomeToolStripMenuItem.Text = "FaceBook"
+        Me.FaceBookToolStripMenuItem.Name = "FaceBookToolStripMenuItem"
+        Me.FaceBookToolStripMenuItem.Size = New System.Drawing.Size(70, 20)
+        Me.FaceBookToolStripMenuItem.Text = "FaceBook"
         '
-        'XtraToolStripMenuItem
+        'TwitterToolStripMenuItem
         '
-        Me.XtraToolStripMenuItem.Name = "XtraToolStripMenuItem"
-        Me.XtraToolStripMenuItem.Size = New System.Drawing.Size(56, 20)
-        Me.XtraToolStripMenuItem.Text = "Twitter"
+        Me.TwitterToolStripMenuItem.Name = "TwitterToolStripMenuItem"
+        Me.TwitterToolStripMenuItem.Size = New System.Drawing.Size(56, 20)
+        Me.TwitterToolStripMenuItem.Text = "Twitter"
         '
         'YouTubeToolStripMenuItem
         '
@@ -116,8 +116,8 @@ Partial Class Form1
     End Sub
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents HomeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents XtraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FaceBookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TwitterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ForwardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YouTubeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

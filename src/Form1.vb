@@ -41,12 +41,12 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub XtraToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XtraToolStripMenuItem.Click
+    Private Sub TwitterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwitterToolStripMenuItem.Click
         On Error Resume Next
         WebBrowser1.Navigate("http://twitter.com")
     End Sub
 
-    Private Sub HomeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeToolStripMenuItem.Click
+    Private Sub FaceBookToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FaceBookToolStripMenuItem.Click
         On Error Resume Next
         WebBrowser1.Navigate("http://facebook.com")
     End Sub
