@@ -31,7 +31,7 @@ Partial Class Form1
         Me.TwitterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.YouTubeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SocialMediaNewsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -47,7 +47,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackToolStripMenuItem, Me.ForwardToolStripMenuItem, Me.FaceBookToolStripMenuItem, Me.TwitterToolStripMenuItem, Me.YouTubeToolStripMenuItem, Me.SocialMediaNewsToolStripMenuItem, Me.ToolStripMenuItem3})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackToolStripMenuItem, Me.ForwardToolStripMenuItem, Me.FaceBookToolStripMenuItem, Me.TwitterToolStripMenuItem, Me.YouTubeToolStripMenuItem, Me.SocialMediaNewsToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(784, 24)
@@ -90,11 +90,11 @@ Partial Class Form1
         Me.SocialMediaNewsToolStripMenuItem.Size = New System.Drawing.Size(118, 20)
         Me.SocialMediaNewsToolStripMenuItem.Text = "Social Media News"
         '
-        'ToolStripMenuItem3
+        'HelpToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(24, 20)
-        Me.ToolStripMenuItem3.Text = "?"
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(24, 20)
+        Me.HelpToolStripMenuItem.Text = "?"
         '
         'Form1
         '
@@ -122,6 +122,6 @@ Partial Class Form1
     Friend WithEvents ForwardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YouTubeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SocialMediaNewsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -74,7 +74,7 @@ Public Class Form1
     ''' <summary>
     ''' The "?" menu item opens the product's home page.
     ''' </summary>
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
         On Error Resume Next
         WebBrowser1.Navigate("http://app-home.example")
     End Sub
